@@ -11,8 +11,9 @@ Public Class FormTests
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(combo, New Object() {EventArgs.Empty})
     End Sub
 
-    Private Shared Function Lines(ByVal list As ListBox) As String()
-        Return list.Items.Cast(Of Object).Select(Function(item) item.ToString()).ToArray()
+    ' What a list or combo box shows for each of its items.
+    Private Shared Function Shown(ByVal control As ListControl, ByVal items As IList) As String()
+        Return items.Cast(Of Object).Select(Function(item) control.GetItemText(item)).ToArray()
     End Function
 
     <Fact>
@@ -20,9 +21,10 @@ Public Class FormTests
         Using form As New authorsAndTitlesForm()
             form.Show()
             Dim authors As ComboBox = CType(form.Controls("Au_idComboBox"), ComboBox)
-            Assert.Equal({"Mara Quill", "Jonah Fenwick", "Lucia Ibarra"}, authors.Items.Cast(Of Object).Select(Function(item) authors.GetItemText(item)).ToArray())
+            Assert.Equal({"Mara Quill", "Jonah Fenwick", "Lucia Ibarra"}, Shown(authors, authors.Items))
             Pick(authors, "111-22-3333")
-            Assert.Equal({"Tides of Paper", "A Lantern for Winter"}, Lines(CType(form.Controls("titlesListBox"), ListBox)))
+            Dim titles As ListBox = CType(form.Controls("titlesListBox"), ListBox)
+            Assert.Equal({"Tides of Paper", "A Lantern for Winter"}, Shown(titles, titles.Items))
         End Using
     End Sub
 
@@ -31,9 +33,10 @@ Public Class FormTests
         Using form As New lookUpEmployeesByJob()
             form.Show()
             Dim jobs As ComboBox = CType(form.Controls("Job_idComboBox"), ComboBox)
-            Assert.Equal({"Shipping Clerk", "Copy Editor", "Art Director"}, jobs.Items.Cast(Of Object).Select(Function(item) jobs.GetItemText(item)).ToArray())
+            Assert.Equal({"Shipping Clerk", "Copy Editor", "Art Director"}, Shown(jobs, jobs.Items))
             Pick(jobs, CShort(2))
-            Assert.Equal({"DLM27182M", "SNP16180F"}, Lines(CType(form.Controls("employeeListBox"), ListBox)))
+            Dim employees As ListBox = CType(form.Controls("employeeListBox"), ListBox)
+            Assert.Equal({"DLM27182M", "SNP16180F"}, Shown(employees, employees.Items))
         End Using
     End Sub
 
@@ -52,13 +55,13 @@ Public Class FormTests
             form.Show()
             Pick(CType(form.Controls("Au_idComboBox"), ComboBox), "111-22-3333")
             Pick(CType(form.Controls("Au_idComboBox"), ComboBox), "333-44-5555")
-            Assert.Empty(Lines(CType(form.Controls("titlesListBox"), ListBox)))
+            Assert.Empty(CType(form.Controls("titlesListBox"), ListBox).Items)
         End Using
         Using form As New lookUpEmployeesByJob()
             form.Show()
             Pick(CType(form.Controls("Job_idComboBox"), ComboBox), CShort(2))
             Pick(CType(form.Controls("Job_idComboBox"), ComboBox), CShort(3))
-            Assert.Empty(Lines(CType(form.Controls("employeeListBox"), ListBox)))
+            Assert.Empty(CType(form.Controls("employeeListBox"), ListBox).Items)
         End Using
     End Sub
 
