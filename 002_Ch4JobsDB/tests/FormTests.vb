@@ -50,6 +50,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub TheProgramsArgumentNamesTheFormThatOpens()
+        Dim application As Type = GetType(authorsAndTitlesForm).Assembly.GetType("Ch4_Jobs_DB.My.MyApplication")
+        For Each name As String In {"lookUpEmployeesByJob", "lookUpJobsByEmpForm"}
+            Dim program As WindowsFormsApplicationBase = CType(Activator.CreateInstance(application), WindowsFormsApplicationBase)
+            Dim arguments As New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({name}))
+            application.GetMethod("OnStartup", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(program, New Object() {arguments})
+            Assert.Equal(name, program.ApplicationContext.MainForm.Name)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AnAuthorWithNoTitlesAndAJobWithNoEmployeesLeaveTheirListsEmpty()
         Using form As New authorsAndTitlesForm()
             form.Show()
