@@ -43,7 +43,9 @@ Friend Class Session
                         Exit Do
                 End Select
             Loop
-        Catch ex As IOException
+        Catch ex As Exception
+            ' The client has gone, or sent what this stand-in does not speak: only this connection ends.
+            Console.Error.WriteLine("PubsServer: " & ex.Message)
         Finally
             stream.Dispose()
         End Try
