@@ -49,7 +49,7 @@ Partial Class authorsAndTitlesForm
         '
         'Au_idComboBox
         '
-        Me.Au_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AuthorsBindingSource, "au_id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
+        Me.Au_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AuthorsBindingSource, "au_id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.Au_idComboBox.DataSource = Me.AuthorsBindingSource
         Me.Au_idComboBox.DisplayMember = "FirstLastName"
         Me.Au_idComboBox.FormattingEnabled = True

@@ -60,7 +60,7 @@ Partial Class lookUpEmployeesByJob
         '
         'Job_idComboBox
         '
-        Me.Job_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JobsBindingSource, "job_id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
+        Me.Job_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.JobsBindingSource, "job_id", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.Job_idComboBox.DataSource = Me.JobsBindingSource
         Me.Job_idComboBox.DisplayMember = "job_desc"
         Me.Job_idComboBox.FormattingEnabled = True

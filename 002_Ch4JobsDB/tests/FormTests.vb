@@ -22,9 +22,10 @@ Public Class FormTests
             form.Show()
             Dim authors As ComboBox = CType(form.Controls("Au_idComboBox"), ComboBox)
             Assert.Equal({"Mara Quill", "Jonah Fenwick", "Lucia Ibarra"}, Shown(authors, authors.Items))
-            Pick(authors, "111-22-3333")
+            Pick(authors, "222-33-4444")
+            Assert.Equal("Jonah Fenwick", authors.Text)
             Dim titles As ListBox = CType(form.Controls("titlesListBox"), ListBox)
-            Assert.Equal({"Tides of Paper", "A Lantern for Winter"}, Shown(titles, titles.Items))
+            Assert.Equal({"A Lantern for Winter", "Counting the Quiet Birds"}, Shown(titles, titles.Items))
         End Using
     End Sub
 
@@ -35,6 +36,7 @@ Public Class FormTests
             Dim jobs As ComboBox = CType(form.Controls("Job_idComboBox"), ComboBox)
             Assert.Equal({"Shipping Clerk", "Copy Editor", "Art Director"}, Shown(jobs, jobs.Items))
             Pick(jobs, CShort(2))
+            Assert.Equal("Copy Editor", jobs.Text)
             Dim employees As ListBox = CType(form.Controls("employeeListBox"), ListBox)
             Assert.Equal({"DLM27182M", "SNP16180F"}, Shown(employees, employees.Items))
         End Using
