@@ -1,5 +1,6 @@
 ' A caller of the data layer: lists the employees; given an employee id and a new last name, it changes
-' that employee's row, saves it with employeeTableAdapter.Update and lists the employees again.
+' that employee's row, saves it with employeeTableAdapter.Update and lists the employees again. An id
+' that no employee has changes nothing.
 Module Program
 
     Sub Main(ByVal args As String())
@@ -8,7 +9,12 @@ Module Program
         adapter.Fill(data.employee)
         List(data.employee)
         If args.Length = 2 Then
-            data.employee.FindByemp_id(args(0)).lname = args(1)
+            Dim employee As PubsEmployeeJobsDataSet.employeeRow = data.employee.FindByemp_id(args(0))
+            If employee Is Nothing Then
+                Console.WriteLine("No employee has the id {0}.", args(0))
+                Return
+            End If
+            employee.lname = args(1)
             adapter.Update(data.employee)
             Console.WriteLine()
             adapter.Fill(data.employee)

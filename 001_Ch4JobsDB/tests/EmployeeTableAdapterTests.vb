@@ -72,4 +72,17 @@ Public Class EmployeeTableAdapterTests
         Assert.Equal("Rowan", Employees().FindByemp_id("KTR31415F").lname)
     End Sub
 
+    <Fact>
+    Public Sub TheExampleGivenAnIdThatNoEmployeeHasSaysSo()
+        Dim output As New IO.StringWriter()
+        Dim saved As IO.TextWriter = Console.Out
+        Console.SetOut(output)
+        Try
+            Type.GetType("Ch4JobsDBExample.Program, Ch4JobsDBExample").GetMethod("Main").Invoke(Nothing, New Object() {New String() {"XYZ99999M", "Wendland"}})
+        Finally
+            Console.SetOut(saved)
+        End Try
+        Assert.EndsWith("No employee has the id XYZ99999M." & Environment.NewLine, output.ToString())
+    End Sub
+
 End Class
