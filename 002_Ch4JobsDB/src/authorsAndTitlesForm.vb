@@ -14,7 +14,7 @@ Public Class authorsAndTitlesForm
         ByVal e As System.EventArgs) Handles Au_idComboBox.SelectionChangeCommitted
 
         titlesListBox.Items.Clear()
-        Dim someAuthor As DataRow
+        Dim titleRow As DataRow
         ' ValueMember makes SelectedValue the au_id key, not the displayed name.
         Dim someAuthor_id As String = Au_idComboBox.SelectedValue.ToString
 
@@ -27,8 +27,8 @@ Public Class authorsAndTitlesForm
 
         ' No titleauthor rows leaves the list empty.
         For Each titleauthorRow In titleauthorRows
-            someAuthor = titleauthorRow.GetParentRow("titles_to_titleauthor")
-            titleName = someAuthor.Item("title").ToString
+            titleRow = titleauthorRow.GetParentRow("titles_to_titleauthor")
+            titleName = titleRow.Item("title").ToString
             titlesListBox.Items.Add(titleName)
         Next
 
