@@ -1,4 +1,4 @@
-' J4 and J5: part 001's employeeTableAdapter reads and saves employees in the database.
+' Part 001's employeeTableAdapter reads and saves employees in the database.
 Public Class EmployeeTableAdapterTests
 
     Private ReadOnly adapter As New employeeTableAdapter()

@@ -1,4 +1,4 @@
-' J1 to J3: each form opened as the program opens it, filled from the database, and an item picked as a user picks it.
+' Each form opened as the program opens it, filled from the database, and an item picked as a user picks it.
 Public Class FormTests
 
     Public Sub New()
